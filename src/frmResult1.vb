@@ -173,7 +173,6 @@ Public Class frmResult1
             ' A frame is shown only around a candidate that passed every check.
             rect_shp(ii).Visible = SensCheck(0, ii)
         Next
-        ObjFont1.Dispose()
 
     End Sub
 

@@ -21,6 +21,12 @@ Public Class frmResult2
         Font2 = New Font(lblName0.Font.FontFamily, lblName0.Font.Size, FontStyle.Strikeout)
         'ｼﾘｰｽﾞ名
         Me.Text = Me.Text + "（" + frmInput.ComboBox1.SelectedItem + "）"
+        lblTani(0) = lblTani0
+        If g_Tani = 0 Then
+            lblTani(0).Text = "[" + My.Resources.res_unit_kgf + "]"
+        Else
+            lblTani(0).Text = "[" + My.Resources.res_unit_n + "]"
+        End If
         rect_shp(0) = rect_shp0
         rect_shp(1) = rect_shp1
         rect_shp(2) = rect_shp2

@@ -1,0 +1,20 @@
+Imports System.IO
+Imports System.Text.RegularExpressions
+
+Public Class ExplanationTests
+
+    <Fact>
+    Public Sub EachButtonsPageStandsBesideTheProgram()
+        Ui.Run(Sub()
+                   Dim f As frmExplanation = ZenroRo.My.MyProject.Forms.frmExplanation
+                   Dim buttons As Button() = {f.cmdExplain1, f.cmdExplain2, f.cmdExplain3, f.cmdExplain4, f.cmdExplain5}
+                   Dim folder As String = Path.GetDirectoryName(GetType(frmExplanation).Assembly.Location)
+                   For i As Integer = 1 To 5
+                       Dim page As String = Path.Combine(folder, ZenroRo.My.Resources.ResourceManager.GetString("res_file_" & i))
+                       Dim subject As String = Regex.Replace(buttons(i - 1).Text, "\s+", " ").Trim()
+                       Assert.Contains(subject, File.ReadAllText(page))
+                   Next
+               End Sub)
+    End Sub
+
+End Class
