@@ -9,6 +9,7 @@ Public Class frmExSub
 
     Private Sub frmExSub_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
         ' 終了ボタンの処理
+        Me.Hide() ' hidden first, so frmExplanation's FormClosing does not close this form again
         If frmExplanation.Visible = True Then
             frmExplanation.Close()
         End If
@@ -32,8 +33,9 @@ Public Class frmExSub
 
     ''' <summary>
     ''' Navigation runs in Shown, not Load, so the form is already on screen when loading starts.
+    ''' frmExplanation calls it again to load another page into the open form.
     ''' </summary>
-    Private Sub frmExSub_Shown(sender As Object, e As EventArgs) Handles Me.Shown
+    Friend Sub frmExSub_Shown(sender As Object, e As EventArgs) Handles Me.Shown
         Dim pathstr As String
         Dim str As String
 
@@ -42,11 +44,13 @@ Public Class frmExSub
         str = Nothing
         ' The page path is StartupPath plus g_FileName, so g_FileName must be set before this form
         ' is shown.
-        WebBrowser1.Navigate(pathstr & "\" & g_FileName, True) 'Move to Html
-        ' Blocks here until the browser reports the page as complete.
-        Do While WebBrowser1.ReadyState <> WebBrowserReadyState.Complete
+        WebBrowser1.Navigate(pathstr & "\" & g_FileName) 'Move to Html
+        ' Waits here, handling messages, until the browser reports the page as complete or the form
+        ' is closed.
+        Do While Me.Visible AndAlso WebBrowser1.ReadyState <> WebBrowserReadyState.Complete
             str = "Wait!"
             Label2.Text = str
+            System.Windows.Forms.Application.DoEvents()
         Loop
         str = ""         ' The message is displayed
     End Sub

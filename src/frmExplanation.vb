@@ -13,31 +13,31 @@ Public Class frmExplanation
 
     ''' <summary>
     ''' Each button stores its page name from the resources in g_FileName before showing frmExSub,
-    ''' which reads it when shown.
+    ''' which reads it when shown, or at once when it is already open.
     ''' </summary>
     Private Sub cmdExplain1_Click(sender As Object, e As EventArgs) Handles cmdExplain1.Click
         g_FileName = My.Resources.res_file_1
-        frmExSub.Show()
+        If frmExSub.Visible Then frmExSub.frmExSub_Shown(Me, EventArgs.Empty) Else frmExSub.Show()
     End Sub
 
     Private Sub cmdExplain2_Click(sender As Object, e As EventArgs) Handles cmdExplain2.Click
         g_FileName = My.Resources.res_file_2
-        frmExSub.Show() 'Move resource Form
+        If frmExSub.Visible Then frmExSub.frmExSub_Shown(Me, EventArgs.Empty) Else frmExSub.Show() 'Move resource Form
     End Sub
 
     Private Sub cmdExplain3_Click(sender As Object, e As EventArgs) Handles cmdExplain3.Click
         g_FileName = My.Resources.res_file_3
-        frmExSub.Show()
+        If frmExSub.Visible Then frmExSub.frmExSub_Shown(Me, EventArgs.Empty) Else frmExSub.Show()
     End Sub
 
     Private Sub cmdExplain4_Click(sender As Object, e As EventArgs) Handles cmdExplain4.Click
         g_FileName = My.Resources.res_file_4
-        frmExSub.Show()
+        If frmExSub.Visible Then frmExSub.frmExSub_Shown(Me, EventArgs.Empty) Else frmExSub.Show()
     End Sub
 
     Private Sub cmdExplain5_Click(sender As Object, e As EventArgs) Handles cmdExplain5.Click
         g_FileName = My.Resources.res_file_5
-        frmExSub.Show()
+        If frmExSub.Visible Then frmExSub.frmExSub_Shown(Me, EventArgs.Empty) Else frmExSub.Show()
     End Sub
 
     Private Sub frmExplanation_FormClosed(sender As Object, e As FormClosedEventArgs)
@@ -45,6 +45,7 @@ Public Class frmExplanation
 
     Private Sub frmExplanation_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
         ' If frm2 exist disappear it.
+        Me.Hide() ' hidden first, so frmExSub's FormClosing does not close this form again
         If frmExSub.Visible Then
             frmExSub.Close()
         End If

@@ -282,6 +282,7 @@ Public Class frmInput
         Dim sb As New SolidBrush(Color.Black)
 
         Dim pc As PictureBox = Picture1
+        pc.Image?.Dispose()
         pc.Image = New Bitmap(pc.Width, pc.Height)
         Dim g As Graphics = Graphics.FromImage(pc.Image)
 
@@ -612,6 +613,7 @@ Public Class frmInput
         p2.Dispose()
         q.Dispose()
         sb.Dispose()
+        f.Dispose()
         g.Dispose()
 
     End Sub

@@ -222,7 +222,7 @@ Module modPrint
             End If
             .CurrentX = LRM
             .CurrentY = .CurrentY + 0.5
-            .Print(RetStr)
+            .Write(RetStr)
             .CurrentX = .ScaleWidth / 2 - .TextWidth(StrTmp) - Rot
             .Print(StrTmp)
             LR1 = LRM
@@ -611,7 +611,7 @@ PrtResult1_error:
             ' Print the line
             .DrawWidth = 2
             .Line(LRM + 10, 4.5, LRM + 10, Yst)         '' Sensor name
-            .Line(LRM + 21.5, 4.5, LRM + 22, Yst)        '' Filter
+            .Line(LRM + 21.5, 4.5, LRM + 21.5, Yst)      '' Filter
             .Line(LRM + 42, 4.5, LRM + 42, Yst)         '' FT
             .Line(LRM + 56, 4.5, LRM + 56, Yst)          '' P
             .Line(LRM + 68, 4.5, LRM + 68, Yst)          '' v

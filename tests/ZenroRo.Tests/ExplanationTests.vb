@@ -17,4 +17,27 @@ Public Class ExplanationTests
                End Sub)
     End Sub
 
+    <Fact>
+    Public Sub PageFormAnswersWhileItsPageLoadsAndReturnClosesBoth()
+        Ui.Run(Sub()
+                   Dim main As frmInput = Ui.Start(Function(d) d.cmdSel1)
+                   main.cmdExplanation.PerformClick()
+                   Ui.Pump()
+                   Dim menu As frmExplanation = ZenroRo.My.MyProject.Forms.frmExplanation
+                   Dim page As frmExSub = ZenroRo.My.MyProject.Forms.frmExSub
+                   Dim shown As String = Nothing
+                   ' Mono's WebBrowser never completes a page, so this runs while the form waits for it.
+                   Ui.WhenShown(page, Sub()
+                                          shown = page.Label2.Text
+                                          page.cmdReturn.PerformClick()
+                                      End Sub)
+                   menu.cmdExplain1.PerformClick()
+                   Ui.Pump()
+                   Assert.Equal("Wait!", shown)
+                   Assert.False(page.Visible)
+                   Assert.False(menu.Visible)
+                   Assert.True(main.Visible)
+               End Sub)
+    End Sub
+
 End Class

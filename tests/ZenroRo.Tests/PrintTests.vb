@@ -22,7 +22,31 @@ Public Class PrintTests
                            Assert.True(Ui.Inked(page) > 20000)
                        End Using
                    Next
+                   ' Each row of the input table, the detection method's among them, keeps to one line.
+                   Using page As New Bitmap(pages(0))
+                       Dim rules As List(Of Integer) = RulesOfInputTable(page)
+                       Assert.Equal(14, rules.Count)
+                       Dim gaps As Integer() = rules.Skip(1).Select(Function(y, i) y - rules(i)).ToArray()
+                       Assert.True(gaps.Max() - gaps.Min() <= 2, String.Join(" ", gaps))
+                   End Using
                End Sub)
     End Sub
+
+    ''' <summary>The rows of page 1 where a rule crosses the whole input table, below the headings.</summary>
+    Private Function RulesOfInputTable(page As Bitmap) As List(Of Integer)
+        Dim rules As New List(Of Integer)
+        Dim last As Integer = 0
+        For y As Integer = 280 To 850
+            Dim whole As Boolean = True
+            For x As Integer = 130 To 580
+                If page.GetPixel(x, y).ToArgb() = Color.White.ToArgb() Then whole = False : Exit For
+            Next
+            If whole Then
+                If last < y - 1 Then rules.Add(y)
+                last = y
+            End If
+        Next
+        Return rules
+    End Function
 
 End Class
