@@ -54,7 +54,7 @@ Public Class frmInput
     ''' and gamma.
     ''' </summary>
     Private Sub frmInput_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
-        Me.Text = Me.Text & " PL-0100.V-040"
+        Me.Text = Me.Text & " " & APP_VER
         opType(0) = opType0
         opType(1) = opType1
         opType(2) = opType2
@@ -127,10 +127,10 @@ Public Class frmInput
 
         ' The text boxes are still empty, so these values seed only the first drawing: alpha 20,
         ' beta 80, gamma 20, L 20. L 20 scales to 400, exactly L_MAX.
-        g_InData.alpha = L_CONST
-        g_InData.beta = SENS_R
-        g_InData.gamma = L_CONST
-        g_InData.L = L_CONST
+        g_InData.alpha = 20
+        g_InData.beta = 80
+        g_InData.gamma = 20
+        g_InData.L = 20
 
         txtDate.Text = Format(Now(), res_date_format)
         Dim dateRead As Date = Now()
@@ -337,7 +337,7 @@ Public Class frmInput
 
         ' The roller offset is 20 drawing units per unit of L, capped at ±L_MAX. For example, L =
         ' 25 gives 500, which is drawn as 400.
-        conv_l = 20 * ll
+        conv_l = L_CONST * ll
         If conv_l > L_MAX Then
             conv_l = CDbl(L_MAX)
         ElseIf conv_l < -L_MAX Then
@@ -374,19 +374,17 @@ Public Class frmInput
             End If
         End If
 
-        ' The 51 here is half of SENS_W and the 36 below is SENS_H; change them together with the
-        ' constants.
-        SensorHigh.x1 = CInt(X0 + SENS_R * Math.Sin(gm * pi) - 51 * Math.Cos(gm * pi))
-        SensorHigh.y1 = CInt(Y0 + SENS_R * Math.Cos(gm * pi) + 51 * Math.Sin(gm * pi))
+        SensorHigh.x1 = CInt(X0 + SENS_R * Math.Sin(gm * pi) - SENS_W / 2 * Math.Cos(gm * pi))
+        SensorHigh.y1 = CInt(Y0 + SENS_R * Math.Cos(gm * pi) + SENS_W / 2 * Math.Sin(gm * pi))
 
-        SensorHigh.x2 = CInt(X0 + SENS_R * Math.Sin(gm * pi) + 51 * Math.Cos(gm * pi))
-        SensorHigh.y2 = CInt(Y0 + SENS_R * Math.Cos(gm * pi) - 51 * Math.Sin(gm * pi))
+        SensorHigh.x2 = CInt(X0 + SENS_R * Math.Sin(gm * pi) + SENS_W / 2 * Math.Cos(gm * pi))
+        SensorHigh.y2 = CInt(Y0 + SENS_R * Math.Cos(gm * pi) - SENS_W / 2 * Math.Sin(gm * pi))
 
-        SensorLow.x1 = CInt(X0 + (SENS_R + 36) * Math.Sin(gm * pi) - 51 * Math.Cos(gm * pi))
-        SensorLow.y1 = CInt(Y0 + (SENS_R + 36) * Math.Cos(gm * pi) + 51 * Math.Sin(gm * pi))
+        SensorLow.x1 = CInt(X0 + (SENS_R + SENS_H) * Math.Sin(gm * pi) - SENS_W / 2 * Math.Cos(gm * pi))
+        SensorLow.y1 = CInt(Y0 + (SENS_R + SENS_H) * Math.Cos(gm * pi) + SENS_W / 2 * Math.Sin(gm * pi))
 
-        SensorLow.x2 = CInt(X0 + (SENS_R + 36) * Math.Sin(gm * pi) + 51 * Math.Cos(gm * pi))
-        SensorLow.y2 = CInt(Y0 + (SENS_R + 36) * Math.Cos(gm * pi) - 51 * Math.Sin(gm * pi))
+        SensorLow.x2 = CInt(X0 + (SENS_R + SENS_H) * Math.Sin(gm * pi) + SENS_W / 2 * Math.Cos(gm * pi))
+        SensorLow.y2 = CInt(Y0 + (SENS_R + SENS_H) * Math.Cos(gm * pi) - SENS_W / 2 * Math.Sin(gm * pi))
 
         ' The side lines reuse the top and bottom end points, so the rectangle closes exactly
         ' after rounding.
@@ -783,7 +781,7 @@ Public Class frmInput
         ' Only the tension follows the unit setting. The roller and bearing weights are always
         ' taken as kg, matching their fixed [kg] labels.
         If g_Tani = 1 Then
-            m = m / 9.8
+            m = m / KNCONV
         End If
 
         ' The wrap angles are measured relative to the mounting angle: alpha minus gamma on one

@@ -48,7 +48,7 @@ Public Class frmResult1
             lblS(ii) = CType(Me.Controls("lblS" + ii.ToString), Label)
         Next
 
-        Dim jj_Max As Integer = 9
+        Dim jj_Max As Integer = SENSNUM
         Dim flg_vsbl As Boolean = True
         ' Types 1 and 2 show eight candidates (rows 0 to 7) and hide row 8. Other types show all
         ' nine.
@@ -103,9 +103,9 @@ Public Class frmResult1
             If g_Tani = 1 Then
 
                 ' Newton display is kgf times 9.8, rounded to whole numbers, so 10.0 becomes "98".
-                lblP1(ii).Text = Format(g_Ft(ii) * 9.8, "0")
-                lblWe(ii).Text = Format(g_Fr(ii) * 9.8, "0")
-                lblP(ii).Text = Format(g_P(ii) * 9.8, "0")
+                lblP1(ii).Text = Format(g_Ft(ii) * KNCONV, "0")
+                lblWe(ii).Text = Format(g_Fr(ii) * KNCONV, "0")
+                lblP(ii).Text = Format(g_P(ii) * KNCONV, "0")
             Else
 
                 lblP1(ii).Text = Format(g_Ft(ii), "0.0")

@@ -51,7 +51,7 @@ Public Class frmResult2
         'ｾﾝｻﾓｼﾞｭｰﾙ出力行数
         Dim intRowNum As Integer
         Dim bDataVisible As Boolean
-        intRowNum = 9
+        intRowNum = SENSNUM
         bDataVisible = True
         ' Type 2 modules have only eight rows, so the ninth row (index 8) is hidden and left out
         ' of the fill and frame loops below.
@@ -96,7 +96,7 @@ Public Class frmResult2
             If g_Tani = 1 Then
                 ' When g_Tani is 1, the force is scaled by 9.8 and shown to one decimal. For
                 ' example, 2.00 becomes 19.6.
-                lblPB(i).Text = Format(g_PB(i) * 9.8, "0.0")
+                lblPB(i).Text = Format(g_PB(i) * KNCONV, "0.0")
             Else
                 lblPB(i).Text = Format(g_PB(i), "0.00")
             End If

@@ -14,7 +14,7 @@ Module modPrint
 	''' </summary>
 	Public Sub PrtResult1(ByRef ap_printer As Printer)
 		Dim i As Integer
-		Dim RetStr, StrTmp, StrWF As String
+		Dim RetStr, StrTmp As String
 		Dim LRM, LR1, RM1 As Integer
 		Dim LabelWidth As Double
 		Dim Value1, Value2 As Double
@@ -36,8 +36,6 @@ Module modPrint
             '----------------------------------------------------------------
             '   Printing Title
             '----------------------------------------------------------------
-            StrWF = "PL-0100.V-040"
-
             .FontName = My.Resources.res_print_font
             .FontSize = 16
             .DrawStyle = 0
@@ -66,7 +64,7 @@ Module modPrint
             .FontSize = 9
             .CurrentX = LRM + My.Resources.res_print_offset_001   ''20161209
             .CurrentY = 2
-            .Print(StrWF)
+            .Print(APP_VER)
 
 
             '----------------------------------------------------------------
@@ -389,7 +387,7 @@ Module modPrint
             .Write("[" & My.Resources.res_unit_t & "]")     ''20161209
 
             '**** 20160622
-            RowCnt = 9
+            RowCnt = SENSNUM
             If g_Type = 2 Then RowCnt = 8
 
             For i = 0 To RowCnt - 1
@@ -408,7 +406,7 @@ Module modPrint
                     ' prints with one decimal under the kgf heading. Leading spaces plus Right$
                     ' right-align the number in a fixed width of 5 or 6 characters. A longer
                     ' number loses its leading digits.
-                    RetStr = Microsoft.VisualBasic.Right$("    " & Format(g_Ft(i) * 9.8, "0"), 5)
+                    RetStr = Microsoft.VisualBasic.Right$("    " & Format(g_Ft(i) * KNCONV, "0"), 5)
                 Else
                     RetStr = Microsoft.VisualBasic.Right$("   " & Format(g_Ft(i), "0.0"), 6)
                 End If
@@ -416,7 +414,7 @@ Module modPrint
 
                 .CurrentX = LRM + 19
                 If g_Tani = 1 Then
-                    RetStr = Microsoft.VisualBasic.Right$("    " & Format(g_Fr(i) * 9.8, "0"), 5)
+                    RetStr = Microsoft.VisualBasic.Right$("    " & Format(g_Fr(i) * KNCONV, "0"), 5)
                 Else
                     RetStr = Microsoft.VisualBasic.Right$("   " & Format(g_Fr(i), "0.0"), 6)
                 End If
@@ -424,7 +422,7 @@ Module modPrint
 
                 .CurrentX = LRM + 27
                 If g_Tani = 1 Then
-                    RetStr = Microsoft.VisualBasic.Right$("    " & Format(g_P(i) * 9.8, "0"), 5)
+                    RetStr = Microsoft.VisualBasic.Right$("    " & Format(g_P(i) * KNCONV, "0"), 5)
                 Else
                     RetStr = Microsoft.VisualBasic.Right$("   " & Format(g_P(i), "0.0"), 6)
                 End If
@@ -544,7 +542,7 @@ PrtResult1_error:
     ''' </summary>
     Public Sub PrtResult2(ByRef ap_printer As Printer)
         Dim i, LRM As Integer
-        Dim RetStr, StrWF As String
+        Dim RetStr As String
         Dim LabelWidth As Double
         Dim Value1, Value2 As Double
         Dim RowCnt As Integer
@@ -560,8 +558,6 @@ PrtResult1_error:
             '   Printing Selected Sensor
             '----------------------------------------------------------------
             LRM = 10            'Left and Right Margin
-
-            StrWF = "PL-0100.V-040"
 
             .FontName = My.Resources.res_print_font
             .FontSize = My.Resources.res_print_font_size_customer    '' 20161209
@@ -590,7 +586,7 @@ PrtResult1_error:
             .FontSize = 9
             .CurrentX = LRM + My.Resources.res_print_offset_001   ''20161209
             .CurrentY = 2
-            .Write(StrWF)
+            .Write(APP_VER)
 
             'Header Print
 
@@ -717,7 +713,7 @@ PrtResult1_error:
             .FontSize = My.Resources.res_print_font_size_title    ''20161209
 
             '**** 20160622
-            RowCnt = 9
+            RowCnt = SENSNUM
             If g_Type = 2 Then RowCnt = 8
             For i = 0 To RowCnt - 1
                 .CurrentY = 42 + i * 2
@@ -765,7 +761,7 @@ PrtResult1_error:
                 If g_Tani = 1 Then
                     ' PB in newtons gets one decimal and PB in kgf gets two. Both are cut to 5
                     ' characters.
-                    RetStr = Microsoft.VisualBasic.Right$("  " & Format(g_PB(i) * 9.8, "0.0"), 5)                    ' PB
+                    RetStr = Microsoft.VisualBasic.Right$("  " & Format(g_PB(i) * KNCONV, "0.0"), 5)                    ' PB
                 Else
                     RetStr = Microsoft.VisualBasic.Right$("  " & Format(g_PB(i), "0.00"), 5)                   ' PB
                 End If
