@@ -258,7 +258,7 @@ Public Class frmInput
     ''' </summary>
     Private Sub ImageDraw(init As Boolean)
 
-        Dim pi As Double
+        Dim rad As Double
         Dim alp As Integer
         Dim bt As Integer
         Dim gm As Integer
@@ -292,8 +292,8 @@ Public Class frmInput
         p2.DashPattern = New Single() {10, 6, 4, 6}
 
 
-        ' This pi is the degree-to-radian factor, not π.
-        pi = g_PI / 180
+        ' Degree-to-radian factor; every angle below is in degrees and is multiplied by it.
+        rad = g_PI / 180
         alp = g_InData.alpha
         bt = g_InData.beta
         gm = g_InData.gamma
@@ -301,33 +301,33 @@ Public Class frmInput
 
 
         If g_InData.fulcrum = 0 Then
-            lnX1.x1 = CInt(X0 + 94 * Math.Sin(gm * pi) + CONV_300 * Math.Cos(gm * pi))
-            lnX1.y1 = CInt(Y0 + 94 * Math.Cos(gm * pi) - CONV_300 * Math.Sin(gm * pi))
+            lnX1.x1 = CInt(X0 + 94 * Math.Sin(gm * rad) + CONV_300 * Math.Cos(gm * rad))
+            lnX1.y1 = CInt(Y0 + 94 * Math.Cos(gm * rad) - CONV_300 * Math.Sin(gm * rad))
 
-            lnX1.x2 = CInt(X0 + 94 * Math.Sin(gm * pi) + CONV_500 * Math.Cos(gm * pi))
-            lnX1.y2 = CInt(Y0 + 94 * Math.Cos(gm * pi) - CONV_500 * Math.Sin(gm * pi))
+            lnX1.x2 = CInt(X0 + 94 * Math.Sin(gm * rad) + CONV_500 * Math.Cos(gm * rad))
+            lnX1.y2 = CInt(Y0 + 94 * Math.Cos(gm * rad) - CONV_500 * Math.Sin(gm * rad))
 
-            lnX2.x1 = CInt(X0 + 87 * Math.Sin(gm * pi) + CONV_400 * Math.Cos(gm * pi))
-            lnX2.y1 = CInt(Y0 + 87 * Math.Cos(gm * pi) - CONV_400 * Math.Sin(gm * pi))
+            lnX2.x1 = CInt(X0 + 87 * Math.Sin(gm * rad) + CONV_400 * Math.Cos(gm * rad))
+            lnX2.y1 = CInt(Y0 + 87 * Math.Cos(gm * rad) - CONV_400 * Math.Sin(gm * rad))
 
-            lnX2.x2 = CInt(X0 + 101 * Math.Sin(gm * pi) + CONV_400 * Math.Cos(gm * pi))
-            lnX2.y2 = CInt(Y0 + 101 * Math.Cos(gm * pi) - CONV_400 * Math.Sin(gm * pi))
+            lnX2.x2 = CInt(X0 + 101 * Math.Sin(gm * rad) + CONV_400 * Math.Cos(gm * rad))
+            lnX2.y2 = CInt(Y0 + 101 * Math.Cos(gm * rad) - CONV_400 * Math.Sin(gm * rad))
         Else
             ' The left fulcrum is the mirror image. Gamma and L are negated and the cosine terms
             ' flip sign, so one set of formulas serves both sides.
             gm = -1 * gm
             ll = -1 * ll
-            lnX1.x1 = CInt(X0 + 94 * Math.Sin(gm * pi) - CONV_300 * Math.Cos(gm * pi))
-            lnX1.y1 = CInt(Y0 + 94 * Math.Cos(gm * pi) + CONV_300 * Math.Sin(gm * pi))
+            lnX1.x1 = CInt(X0 + 94 * Math.Sin(gm * rad) - CONV_300 * Math.Cos(gm * rad))
+            lnX1.y1 = CInt(Y0 + 94 * Math.Cos(gm * rad) + CONV_300 * Math.Sin(gm * rad))
 
-            lnX1.x2 = CInt(X0 + 94 * Math.Sin(gm * pi) - CONV_500 * Math.Cos(gm * pi))
-            lnX1.y2 = CInt(Y0 + 94 * Math.Cos(gm * pi) + CONV_500 * Math.Sin(gm * pi))
+            lnX1.x2 = CInt(X0 + 94 * Math.Sin(gm * rad) - CONV_500 * Math.Cos(gm * rad))
+            lnX1.y2 = CInt(Y0 + 94 * Math.Cos(gm * rad) + CONV_500 * Math.Sin(gm * rad))
 
-            lnX2.x1 = CInt(X0 + 87 * Math.Sin(gm * pi) - CONV_400 * Math.Cos(gm * pi))
-            lnX2.y1 = CInt(Y0 + 87 * Math.Cos(gm * pi) + CONV_400 * Math.Sin(gm * pi))
+            lnX2.x1 = CInt(X0 + 87 * Math.Sin(gm * rad) - CONV_400 * Math.Cos(gm * rad))
+            lnX2.y1 = CInt(Y0 + 87 * Math.Cos(gm * rad) + CONV_400 * Math.Sin(gm * rad))
 
-            lnX2.x2 = CInt(X0 + 101 * Math.Sin(gm * pi) - CONV_400 * Math.Cos(gm * pi))
-            lnX2.y2 = CInt(Y0 + 101 * Math.Cos(gm * pi) + CONV_400 * Math.Sin(gm * pi))
+            lnX2.x2 = CInt(X0 + 101 * Math.Sin(gm * rad) - CONV_400 * Math.Cos(gm * rad))
+            lnX2.y2 = CInt(Y0 + 101 * Math.Cos(gm * rad) + CONV_400 * Math.Sin(gm * rad))
         End If
 
         q.Color = Color.Black
@@ -344,8 +344,8 @@ Public Class frmInput
             conv_l = -L_MAX
         End If
 
-        rollX = CInt(X0 - conv(CInt(conv_l)) * Math.Cos(gm * pi))
-        rollY = CInt(Y0 + conv(CInt(conv_l)) * Math.Sin(gm * pi))
+        rollX = CInt(X0 - conv(CInt(conv_l)) * Math.Cos(gm * rad))
+        rollY = CInt(Y0 + conv(CInt(conv_l)) * Math.Sin(gm * rad))
 
         ' The aqua arcs appear only on a user redraw: two quarter arcs on opposite sides, turned a
         ' quarter turn between the two fulcrum sides.
@@ -374,17 +374,17 @@ Public Class frmInput
             End If
         End If
 
-        SensorHigh.x1 = CInt(X0 + SENS_R * Math.Sin(gm * pi) - SENS_W / 2 * Math.Cos(gm * pi))
-        SensorHigh.y1 = CInt(Y0 + SENS_R * Math.Cos(gm * pi) + SENS_W / 2 * Math.Sin(gm * pi))
+        SensorHigh.x1 = CInt(X0 + SENS_R * Math.Sin(gm * rad) - SENS_W / 2 * Math.Cos(gm * rad))
+        SensorHigh.y1 = CInt(Y0 + SENS_R * Math.Cos(gm * rad) + SENS_W / 2 * Math.Sin(gm * rad))
 
-        SensorHigh.x2 = CInt(X0 + SENS_R * Math.Sin(gm * pi) + SENS_W / 2 * Math.Cos(gm * pi))
-        SensorHigh.y2 = CInt(Y0 + SENS_R * Math.Cos(gm * pi) - SENS_W / 2 * Math.Sin(gm * pi))
+        SensorHigh.x2 = CInt(X0 + SENS_R * Math.Sin(gm * rad) + SENS_W / 2 * Math.Cos(gm * rad))
+        SensorHigh.y2 = CInt(Y0 + SENS_R * Math.Cos(gm * rad) - SENS_W / 2 * Math.Sin(gm * rad))
 
-        SensorLow.x1 = CInt(X0 + (SENS_R + SENS_H) * Math.Sin(gm * pi) - SENS_W / 2 * Math.Cos(gm * pi))
-        SensorLow.y1 = CInt(Y0 + (SENS_R + SENS_H) * Math.Cos(gm * pi) + SENS_W / 2 * Math.Sin(gm * pi))
+        SensorLow.x1 = CInt(X0 + (SENS_R + SENS_H) * Math.Sin(gm * rad) - SENS_W / 2 * Math.Cos(gm * rad))
+        SensorLow.y1 = CInt(Y0 + (SENS_R + SENS_H) * Math.Cos(gm * rad) + SENS_W / 2 * Math.Sin(gm * rad))
 
-        SensorLow.x2 = CInt(X0 + (SENS_R + SENS_H) * Math.Sin(gm * pi) + SENS_W / 2 * Math.Cos(gm * pi))
-        SensorLow.y2 = CInt(Y0 + (SENS_R + SENS_H) * Math.Cos(gm * pi) - SENS_W / 2 * Math.Sin(gm * pi))
+        SensorLow.x2 = CInt(X0 + (SENS_R + SENS_H) * Math.Sin(gm * rad) + SENS_W / 2 * Math.Cos(gm * rad))
+        SensorLow.y2 = CInt(Y0 + (SENS_R + SENS_H) * Math.Cos(gm * rad) - SENS_W / 2 * Math.Sin(gm * rad))
 
         ' The side lines reuse the top and bottom end points, so the rectangle closes exactly
         ' after rounding.
@@ -404,27 +404,27 @@ Public Class frmInput
         g.DrawLine(s, SensorRight.x1, SensorRight.y1, SensorRight.x2, SensorRight.y2)
 
 
-        Lx.x1 = CInt(X0 - conv(3000) * Math.Cos(gm * pi))
-        Lx.y1 = CInt(Y0 + conv(3000) * Math.Sin(gm * pi))
+        Lx.x1 = CInt(X0 - conv(3000) * Math.Cos(gm * rad))
+        Lx.y1 = CInt(Y0 + conv(3000) * Math.Sin(gm * rad))
 
-        Lx.x2 = CInt(X0 + conv(3000) * Math.Cos(gm * pi))
-        Lx.y2 = CInt(Y0 - conv(3000) * Math.Sin(gm * pi))
+        Lx.x2 = CInt(X0 + conv(3000) * Math.Cos(gm * rad))
+        Lx.y2 = CInt(Y0 - conv(3000) * Math.Sin(gm * rad))
 
         g.DrawLine(p, Lx.x1, Lx.y1, Lx.x2, Lx.y2)
 
-        Ly.x1 = CInt(X0 - conv(3000) * Math.Sin(gm * pi))
-        Ly.y1 = CInt(Y0 - conv(3000) * Math.Cos(gm * pi))
+        Ly.x1 = CInt(X0 - conv(3000) * Math.Sin(gm * rad))
+        Ly.y1 = CInt(Y0 - conv(3000) * Math.Cos(gm * rad))
 
-        Ly.x2 = CInt(X0 + conv(3000) * Math.Sin(gm * pi))
-        Ly.y2 = CInt(Y0 + conv(3000) * Math.Cos(gm * pi))
+        Ly.x2 = CInt(X0 + conv(3000) * Math.Sin(gm * rad))
+        Ly.y2 = CInt(Y0 + conv(3000) * Math.Cos(gm * rad))
 
         g.DrawLine(p2, Ly.x1, Ly.y1, Ly.x2, Ly.y2)
 
-        Ly1.x1 = CInt(rollX - conv(3000) * Math.Sin(gm * pi))
-        Ly1.y1 = CInt(rollY - conv(3000) * Math.Cos(gm * pi))
+        Ly1.x1 = CInt(rollX - conv(3000) * Math.Sin(gm * rad))
+        Ly1.y1 = CInt(rollY - conv(3000) * Math.Cos(gm * rad))
 
-        Ly1.x2 = CInt(rollX + conv(3000) * Math.Sin(gm * pi))
-        Ly1.y2 = CInt(rollY + conv(3000) * Math.Cos(gm * pi))
+        Ly1.x2 = CInt(rollX + conv(3000) * Math.Sin(gm * rad))
+        Ly1.y2 = CInt(rollY + conv(3000) * Math.Cos(gm * rad))
 
         g.DrawLine(p, Ly1.x1, Ly1.y1, Ly1.x2, Ly1.y2)
 
@@ -452,65 +452,65 @@ Public Class frmInput
         ' When the wrap angles sum to 180 or more, the web leaves from the opposite side of the
         ' roller and the tension arrow points the other way.
         If alp + bt >= 180 Then
-            WebRight.x1 = CInt(rollX - ROLL_R * Math.Cos(hsi * pi))
-            WebRight.y1 = CInt(rollY + ROLL_R * Math.Sin(hsi * pi))
-            WebRight.x2 = CInt(WebRight.x1 + WEB_LEN * Math.Sin(hsi * pi))
-            WebRight.y2 = CInt(WebRight.y1 + WEB_LEN * Math.Cos(hsi * pi))
+            WebRight.x1 = CInt(rollX - ROLL_R * Math.Cos(hsi * rad))
+            WebRight.y1 = CInt(rollY + ROLL_R * Math.Sin(hsi * rad))
+            WebRight.x2 = CInt(WebRight.x1 + WEB_LEN * Math.Sin(hsi * rad))
+            WebRight.y2 = CInt(WebRight.y1 + WEB_LEN * Math.Cos(hsi * rad))
 
-            WebLeft.x1 = CInt(rollX + ROLL_R * Math.Cos(lsi * pi))
-            WebLeft.y1 = CInt(rollY + ROLL_R * Math.Sin(lsi * pi))
-            WebLeft.x2 = CInt(WebLeft.x1 - WEB_LEN * Math.Sin(lsi * pi))
-            WebLeft.y2 = CInt(WebLeft.y1 + WEB_LEN * Math.Cos(lsi * pi))
+            WebLeft.x1 = CInt(rollX + ROLL_R * Math.Cos(lsi * rad))
+            WebLeft.y1 = CInt(rollY + ROLL_R * Math.Sin(lsi * rad))
+            WebLeft.x2 = CInt(WebLeft.x1 - WEB_LEN * Math.Sin(lsi * rad))
+            WebLeft.y2 = CInt(WebLeft.y1 + WEB_LEN * Math.Cos(lsi * rad))
 
             g.DrawLine(s, WebRight.x1, WebRight.y1, WebRight.x2, WebRight.y2)
             g.DrawLine(s, WebLeft.x1, WebLeft.y1, WebLeft.x2, WebLeft.y2)
 
             Lt.x1 = rollX
             Lt.y1 = rollY
-            Lt.x2 = CInt(rollX - TOT_LEN * Math.Sin(((hsi - lsi) / 2) * pi))
-            Lt.y2 = CInt(rollY - TOT_LEN * Math.Cos(((hsi - lsi) / 2) * pi))
+            Lt.x2 = CInt(rollX - TOT_LEN * Math.Sin(((hsi - lsi) / 2) * rad))
+            Lt.y2 = CInt(rollY - TOT_LEN * Math.Cos(((hsi - lsi) / 2) * rad))
 
             Lar.x1 = Lt.x2
             Lar.y1 = Lt.y2
             Lal.x1 = Lt.x2
             Lal.y1 = Lt.y2
 
-            Lar.x2 = CInt(Lt.x2 - Math.Sin(((0 - (hsi - lsi)) / 2 + 45) * pi) * ARR_LEN)
-            Lar.y2 = CInt(Lt.y2 + Math.Cos(((0 - (hsi - lsi)) / 2 + 45) * pi) * ARR_LEN)
-            Lal.x2 = CInt(Lt.x2 + Math.Sin(((hsi - lsi) / 2 + 45) * pi) * ARR_LEN)
-            Lal.y2 = CInt(Lt.y2 + Math.Cos(((hsi - lsi) / 2 + 45) * pi) * ARR_LEN)
+            Lar.x2 = CInt(Lt.x2 - Math.Sin(((0 - (hsi - lsi)) / 2 + 45) * rad) * ARR_LEN)
+            Lar.y2 = CInt(Lt.y2 + Math.Cos(((0 - (hsi - lsi)) / 2 + 45) * rad) * ARR_LEN)
+            Lal.x2 = CInt(Lt.x2 + Math.Sin(((hsi - lsi) / 2 + 45) * rad) * ARR_LEN)
+            Lal.y2 = CInt(Lt.y2 + Math.Cos(((hsi - lsi) / 2 + 45) * rad) * ARR_LEN)
 
             g.DrawLine(s, Lt.x1, Lt.y1, Lt.x2, Lt.y2)
             g.DrawLine(s, Lar.x1, Lar.y1, Lar.x2, Lar.y2)
             g.DrawLine(s, Lal.x1, Lal.y1, Lal.x2, Lal.y2)
         Else
-            WebRight.x1 = CInt(rollX + ROLL_R * Math.Cos(hsi * pi))
-            WebRight.y1 = CInt(rollY - ROLL_R * Math.Sin(hsi * pi))
-            WebRight.x2 = CInt(WebRight.x1 + WEB_LEN * Math.Sin(hsi * pi))
-            WebRight.y2 = CInt(WebRight.y1 + WEB_LEN * Math.Cos(hsi * pi))
+            WebRight.x1 = CInt(rollX + ROLL_R * Math.Cos(hsi * rad))
+            WebRight.y1 = CInt(rollY - ROLL_R * Math.Sin(hsi * rad))
+            WebRight.x2 = CInt(WebRight.x1 + WEB_LEN * Math.Sin(hsi * rad))
+            WebRight.y2 = CInt(WebRight.y1 + WEB_LEN * Math.Cos(hsi * rad))
 
-            WebLeft.x1 = CInt(rollX - ROLL_R * Math.Cos(lsi * pi))
-            WebLeft.y1 = CInt(rollY - ROLL_R * Math.Sin(lsi * pi))
-            WebLeft.x2 = CInt(WebLeft.x1 - WEB_LEN * Math.Sin(lsi * pi))
-            WebLeft.y2 = CInt(WebLeft.y1 + WEB_LEN * Math.Cos(lsi * pi))
+            WebLeft.x1 = CInt(rollX - ROLL_R * Math.Cos(lsi * rad))
+            WebLeft.y1 = CInt(rollY - ROLL_R * Math.Sin(lsi * rad))
+            WebLeft.x2 = CInt(WebLeft.x1 - WEB_LEN * Math.Sin(lsi * rad))
+            WebLeft.y2 = CInt(WebLeft.y1 + WEB_LEN * Math.Cos(lsi * rad))
 
             g.DrawLine(s, WebRight.x1, WebRight.y1, WebRight.x2, WebRight.y2) 'WEB
             g.DrawLine(s, WebLeft.x1, WebLeft.y1, WebLeft.x2, WebLeft.y2) 'WEB
 
             Lt.x1 = rollX
             Lt.y1 = rollY
-            Lt.x2 = CInt(rollX + TOT_LEN * Math.Sin(((hsi - lsi) / 2) * pi))
-            Lt.y2 = CInt(rollY + TOT_LEN * Math.Cos(((hsi - lsi) / 2) * pi))
+            Lt.x2 = CInt(rollX + TOT_LEN * Math.Sin(((hsi - lsi) / 2) * rad))
+            Lt.y2 = CInt(rollY + TOT_LEN * Math.Cos(((hsi - lsi) / 2) * rad))
 
             Lar.x1 = Lt.x2
             Lar.y1 = Lt.y2
             Lal.x1 = Lt.x2
             Lal.y1 = Lt.y2
 
-            Lar.x2 = CInt(Lt.x2 - Math.Sin(((hsi - lsi) / 2 + 45) * pi) * ARR_LEN)
-            Lar.y2 = CInt(Lt.y2 - Math.Cos(((hsi - lsi) / 2 + 45) * pi) * ARR_LEN)
-            Lal.x2 = CInt(Lt.x2 + Math.Sin(((0 - (hsi - lsi)) / 2 + 45) * pi) * ARR_LEN)
-            Lal.y2 = CInt(Lt.y2 - Math.Cos(((0 - (hsi - lsi)) / 2 + 45) * pi) * ARR_LEN)
+            Lar.x2 = CInt(Lt.x2 - Math.Sin(((hsi - lsi) / 2 + 45) * rad) * ARR_LEN)
+            Lar.y2 = CInt(Lt.y2 - Math.Cos(((hsi - lsi) / 2 + 45) * rad) * ARR_LEN)
+            Lal.x2 = CInt(Lt.x2 + Math.Sin(((0 - (hsi - lsi)) / 2 + 45) * rad) * ARR_LEN)
+            Lal.y2 = CInt(Lt.y2 - Math.Cos(((0 - (hsi - lsi)) / 2 + 45) * rad) * ARR_LEN)
 
             ' In this branch the tension arrow is left out of the first drawing; in the other
             ' branch it is always drawn.
@@ -526,27 +526,27 @@ Public Class frmInput
         If init = True Then
 
             g.DrawLine(q, X0 - conv(3000), SensorLow.y1, X0 + conv(3000), SensorLow.y1)
-            x = CInt(conv(1000) * Math.Sin(gm * pi))
-            y = CInt(conv(1000) * Math.Cos(gm * pi))
+            x = CInt(conv(1000) * Math.Sin(gm * rad))
+            y = CInt(conv(1000) * Math.Cos(gm * rad))
             g.DrawLine(q, X0 - x, Y0 - y, rollX - x, rollY - y)
 
-            conv_l = (45 + gm) * pi
+            conv_l = (45 + gm) * rad
             g.DrawLine(q, CInt(rollX - x), CInt(rollY - y), CInt(rollX - x + ARR_LEN * Math.Cos(conv_l)), CInt(rollY - y - ARR_LEN * Math.Sin(conv_l)))
-            conv_l = (45 - gm) * pi
+            conv_l = (45 - gm) * rad
             g.DrawLine(q, CInt(rollX - x), CInt(rollY - y), CInt(rollX - x + ARR_LEN * Math.Cos(conv_l)), CInt(rollY - y + ARR_LEN * Math.Sin(conv_l)))
-            g.DrawString("+l", f, sb, CInt(rollX - conv(1200) * Math.Sin(gm * pi) + conv(SENS_R)), CInt(rollY - conv(1000) * Math.Cos(gm * pi) - conv(L_MAX)))
+            g.DrawString("+l", f, sb, CInt(rollX - conv(1200) * Math.Sin(gm * rad) + conv(SENS_R)), CInt(rollY - conv(1000) * Math.Cos(gm * rad) - conv(L_MAX)))
 
-            g.DrawLine(q, SensorHigh.x2, SensorHigh.y2, CInt(SensorHigh.x2 + 800 * Math.Cos(gm * pi)), CInt(SensorHigh.y2 - 800 * Math.Sin(gm * pi)))
+            g.DrawLine(q, SensorHigh.x2, SensorHigh.y2, CInt(SensorHigh.x2 + 800 * Math.Cos(gm * rad)), CInt(SensorHigh.y2 - 800 * Math.Sin(gm * rad)))
 
-            x = CInt(X0 + conv(800) * Math.Cos(gm * pi))
-            y = CInt(Y0 - conv(800) * Math.Sin(gm * pi))
-            g.DrawLine(q, x, y, CInt(x + SENS_R * Math.Sin(gm * pi)), CInt(y + SENS_R * Math.Cos(gm * pi)))
+            x = CInt(X0 + conv(800) * Math.Cos(gm * rad))
+            y = CInt(Y0 - conv(800) * Math.Sin(gm * rad))
+            g.DrawLine(q, x, y, CInt(x + SENS_R * Math.Sin(gm * rad)), CInt(y + SENS_R * Math.Cos(gm * rad)))
 
-            conv_l = (45 + gm) * pi
+            conv_l = (45 + gm) * rad
             g.DrawLine(q, x, y, CInt(x + ARR_LEN * Math.Sin(conv_l)), CInt(y + ARR_LEN * Math.Cos(conv_l)))
-            conv_l = (45 - gm) * pi
+            conv_l = (45 - gm) * rad
             g.DrawLine(q, x, y, CInt(x - ARR_LEN * Math.Sin(conv_l)), CInt(y + ARR_LEN * Math.Cos(conv_l)))
-            g.DrawString("+h", f, sb, CInt(X0 + conv(880) * Math.Cos(gm * pi) + 40 * Math.Sin(gm * pi)), CInt(Y0 - conv(880) * Math.Sin(gm * pi) + 40 * Math.Cos(gm * pi)))
+            g.DrawString("+h", f, sb, CInt(X0 + conv(880) * Math.Cos(gm * rad) + 40 * Math.Sin(gm * rad)), CInt(Y0 - conv(880) * Math.Sin(gm * rad) + 40 * Math.Cos(gm * rad)))
 
             q.Color = Color.Blue
             g.DrawArc(q, New Rectangle(rollX - conv(780), rollY - conv(780), conv(1560), conv(1560)), 20, 70)
@@ -554,10 +554,10 @@ Public Class frmInput
             x = conv(2390)
             y = conv(2490)
 
-            conv_l = 15 * pi
+            conv_l = 15 * rad
             g.DrawLine(q, x, y, CInt(x + ARR_LEN * Math.Sin(conv_l)), CInt(y + ARR_LEN * Math.Cos(conv_l)))
 
-            conv_l = (80 - 25) * pi
+            conv_l = (80 - 25) * rad
             g.DrawLine(q, x, y, CInt(x - ARR_LEN * Math.Sin(conv_l)), CInt(y + ARR_LEN * Math.Cos(conv_l)))
 
             g.DrawString(res_unit_a, f, sb, conv(2000), conv(2840))
@@ -568,10 +568,10 @@ Public Class frmInput
             x = conv(1050)
             y = conv(1700)
 
-            conv_l = 15 * pi
+            conv_l = 15 * rad
             g.DrawLine(q, x, y, CInt(x + ARR_LEN * Math.Sin(conv_l)), CInt(y + ARR_LEN * Math.Cos(conv_l)))
 
-            conv_l = (80 - 15) * pi
+            conv_l = (80 - 15) * rad
             g.DrawLine(q, x, y, CInt(x - ARR_LEN * Math.Sin(conv_l)), CInt(y + ARR_LEN * Math.Cos(conv_l)))
 
             g.DrawString(res_unit_b, f, sb, conv(700), conv(2800))
@@ -579,25 +579,25 @@ Public Class frmInput
             q.Color = Color.Red
             g.DrawArc(q, New Rectangle(SensorLow.x1 + conv(420), SensorLow.y1 - conv(500), conv(600), conv(600)), -25, 65)
 
-            x = CInt(SensorLow.x1 + conv(1040) * Math.Cos(gm * pi))
-            y = CInt(SensorLow.y1 - conv(940) * Math.Sin(gm * pi))
-            conv_l = (40 + gm) * pi
+            x = CInt(SensorLow.x1 + conv(1040) * Math.Cos(gm * rad))
+            y = CInt(SensorLow.y1 - conv(940) * Math.Sin(gm * rad))
+            conv_l = (40 + gm) * rad
             g.DrawLine(q, x, y, CInt(x + ARR_LEN * Math.Sin(conv_l)), CInt(y + ARR_LEN * Math.Cos(conv_l))) ' Tr
 
-            conv_l = (45 - gm) * pi
+            conv_l = (45 - gm) * rad
             g.DrawLine(q, x, y, CInt(x - ARR_LEN * Math.Sin(conv_l)), CInt(y + ARR_LEN * Math.Cos(conv_l))) ' Tr-
 
             g.DrawString(res_unit_r, f, sb, SensorLow.x1 + conv(1100), SensorLow.y1 - conv(300))
 
-            x = CInt(WebRight.x2 + conv(500) * Math.Sin(alp * pi))
-            y = CInt(WebRight.y2 + conv(500) * Math.Cos(alp * pi))
+            x = CInt(WebRight.x2 + conv(500) * Math.Sin(alp * rad))
+            y = CInt(WebRight.y2 + conv(500) * Math.Cos(alp * rad))
             q.Color = Color.Black
             g.DrawLine(q, WebRight.x2, WebRight.y2, x, y)
 
-            conv_l = 55 * pi
+            conv_l = 55 * rad
             g.DrawLine(q, x, y, CInt(x - ARR_LEN * Math.Sin(conv_l)), CInt(y - ARR_LEN * Math.Cos(conv_l))) ' V
 
-            conv_l = 25 * pi
+            conv_l = 25 * rad
             g.DrawLine(q, x, y, CInt(x + ARR_LEN * Math.Sin(conv_l)), CInt(y - ARR_LEN * Math.Cos(conv_l))) ' V+
 
             g.DrawString(res_unit_v, f, sb, CInt(x + ARR_LEN * Math.Sin(conv_l)), CInt(y - ARR_LEN * Math.Cos(conv_l)))
@@ -631,7 +631,6 @@ Public Class frmInput
 
         ' selection
         Dim i As Integer
-        Dim pi As Double = g_PI / 180
         g_Type = funcGetType()
 
         ' method
@@ -759,7 +758,7 @@ Public Class frmInput
     ''' </summary>
     Private Sub GetP(ByVal i As Int32)
 
-        Dim pi As Double
+        Dim rad As Double
 
         Dim m As Double
         Dim k1 As Double
@@ -774,7 +773,7 @@ Public Class frmInput
         Dim BT As Integer
         Dim GM As Integer
 
-        pi = g_PI / 180
+        rad = g_PI / 180
 
         ' Tfs: N -> kgf
         m = g_InData.Tfs
@@ -807,8 +806,8 @@ Public Class frmInput
         ' k1 scales tension into sensor load and k2 scales roller weight. With L = 0, c = 0 and AL
         ' = BT = GM = 0, k1 = 2a / 2a = 1 and k2 = 0.5; L = a doubles both, giving 2 and 1. c
         ' already includes the bearing height H.
-        k1 = 1 / (2 * a) * ((a + g_InData.L) * Math.Cos(AL * pi) - c * Math.Sin(AL * pi) + (a + g_InData.L) * Math.Cos(BT * pi) + c * Math.Sin(BT * pi))
-        k2 = 1 / (2 * a) * ((a + g_InData.L) * Math.Cos(GM * pi) + c * Math.Sin(GM * pi))
+        k1 = 1 / (2 * a) * ((a + g_InData.L) * Math.Cos(AL * rad) - c * Math.Sin(AL * rad) + (a + g_InData.L) * Math.Cos(BT * rad) + c * Math.Sin(BT * rad))
+        k2 = 1 / (2 * a) * ((a + g_InData.L) * Math.Cos(GM * rad) + c * Math.Sin(GM * rad))
 
         If g_InData.method = 0 Or g_InData.method = 1 Or g_InData.method = 2 Then
             g_Ft(i) = k1 * m

@@ -864,10 +864,10 @@ PrtResult2_error:
             Dim Al_X, Sh_X As Integer
             Dim Bxx, Byy As Integer
             Dim P1x, P1y, P2x, P2y As Double
-            Dim pai As Double
+            Dim rad As Double
 
             ' Degree-to-radian factor; every angle below is in degrees and is multiplied by it.
-            pai = g_PI / 180
+            rad = g_PI / 180
 
             ' alpha, beta and gamma are Integer, so the diagram works in whole degrees.
             alpha = g_InData.alpha
@@ -928,17 +928,17 @@ PrtResult2_error:
             .DrawWidth = 2
             If g_InData.fulcrum = 0 Then
                 'Left to grasp the Block
-                P1x = (AC_Width + AC_l_AB) * Math.Sin(gamma * pai) + AC_Height_H * Math.Cos(gamma * pai)
-                P1y = (AC_Width + AC_l_AB) * Math.Cos(gamma * pai) - AC_Height_H * Math.Sin(gamma * pai)
-                P2x = (AC_Width + AC_l_AB) * Math.Sin(gamma * pai) + (AC_Height_H + AC_Height_Block) * Math.Cos(gamma * pai)
-                P2y = (AC_Width + AC_l_AB) * Math.Cos(gamma * pai) - (AC_Height_H + AC_Height_Block) * Math.Sin(gamma * pai)
+                P1x = (AC_Width + AC_l_AB) * Math.Sin(gamma * rad) + AC_Height_H * Math.Cos(gamma * rad)
+                P1y = (AC_Width + AC_l_AB) * Math.Cos(gamma * rad) - AC_Height_H * Math.Sin(gamma * rad)
+                P2x = (AC_Width + AC_l_AB) * Math.Sin(gamma * rad) + (AC_Height_H + AC_Height_Block) * Math.Cos(gamma * rad)
+                P2y = (AC_Width + AC_l_AB) * Math.Cos(gamma * rad) - (AC_Height_H + AC_Height_Block) * Math.Sin(gamma * rad)
                 .Line(P1x, P1y, P2x, P2y)
 
                 'Left to grasp the Base
-                P1x = (AC_Width + AC_BLOCKShortSide) * Math.Sin(gamma * pai) + ACO_Width_Bend * Math.Cos(gamma * pai)
-                P1y = (AC_Width + AC_BLOCKShortSide) * Math.Cos(gamma * pai) - ACO_Width_Bend * Math.Sin(gamma * pai)
-                P2x = (AC_Width + AC_BLOCKShortSide + AC_Height_Block) * Math.Sin(gamma * pai) + ACO_Width_Bend * Math.Cos(gamma * pai)
-                P2y = (AC_Width + AC_BLOCKShortSide + AC_Height_Block) * Math.Cos(gamma * pai) - ACO_Width_Bend * Math.Sin(gamma * pai)
+                P1x = (AC_Width + AC_BLOCKShortSide) * Math.Sin(gamma * rad) + ACO_Width_Bend * Math.Cos(gamma * rad)
+                P1y = (AC_Width + AC_BLOCKShortSide) * Math.Cos(gamma * rad) - ACO_Width_Bend * Math.Sin(gamma * rad)
+                P2x = (AC_Width + AC_BLOCKShortSide + AC_Height_Block) * Math.Sin(gamma * rad) + ACO_Width_Bend * Math.Cos(gamma * rad)
+                P2y = (AC_Width + AC_BLOCKShortSide + AC_Height_Block) * Math.Cos(gamma * rad) - ACO_Width_Bend * Math.Sin(gamma * rad)
                 .Line(P1x, P1y, P2x, P2y)
             Else
                 ' Negating gamma and L and flipping the sign of the sideways term mirrors the
@@ -949,17 +949,17 @@ PrtResult2_error:
                 L = -1 * L
 
                 'Left to grasp the Block
-                P1x = (AC_Width + AC_l_AB) * Math.Sin(gamma * pai) - AC_Height_H * Math.Cos(gamma * pai)
-                P1y = (AC_Width + AC_l_AB) * Math.Cos(gamma * pai) + AC_Height_H * Math.Sin(gamma * pai)
-                P2x = (AC_Width + AC_l_AB) * Math.Sin(gamma * pai) - (AC_Height_H + AC_Height_Block) * Math.Cos(gamma * pai)
-                P2y = (AC_Width + AC_l_AB) * Math.Cos(gamma * pai) + (AC_Height_H + AC_Height_Block) * Math.Sin(gamma * pai)
+                P1x = (AC_Width + AC_l_AB) * Math.Sin(gamma * rad) - AC_Height_H * Math.Cos(gamma * rad)
+                P1y = (AC_Width + AC_l_AB) * Math.Cos(gamma * rad) + AC_Height_H * Math.Sin(gamma * rad)
+                P2x = (AC_Width + AC_l_AB) * Math.Sin(gamma * rad) - (AC_Height_H + AC_Height_Block) * Math.Cos(gamma * rad)
+                P2y = (AC_Width + AC_l_AB) * Math.Cos(gamma * rad) + (AC_Height_H + AC_Height_Block) * Math.Sin(gamma * rad)
                 .Line(P1x, P1y, P2x, P2y)
 
                 'Left to grasp the Base
-                P1x = (AC_Width + AC_BLOCKShortSide) * Math.Sin(gamma * pai) - ACO_Width_Bend * Math.Cos(gamma * pai)
-                P1y = (AC_Width + AC_BLOCKShortSide) * Math.Cos(gamma * pai) + ACO_Width_Bend * Math.Sin(gamma * pai)
-                P2x = (AC_Width + AC_BLOCKShortSide + AC_Height_Block) * Math.Sin(gamma * pai) - ACO_Width_Bend * Math.Cos(gamma * pai)
-                P2y = (AC_Width + AC_BLOCKShortSide + AC_Height_Block) * Math.Cos(gamma * pai) + ACO_Width_Bend * Math.Sin(gamma * pai)
+                P1x = (AC_Width + AC_BLOCKShortSide) * Math.Sin(gamma * rad) - ACO_Width_Bend * Math.Cos(gamma * rad)
+                P1y = (AC_Width + AC_BLOCKShortSide) * Math.Cos(gamma * rad) + ACO_Width_Bend * Math.Sin(gamma * rad)
+                P2x = (AC_Width + AC_BLOCKShortSide + AC_Height_Block) * Math.Sin(gamma * rad) - ACO_Width_Bend * Math.Cos(gamma * rad)
+                P2y = (AC_Width + AC_BLOCKShortSide + AC_Height_Block) * Math.Cos(gamma * rad) + ACO_Width_Bend * Math.Sin(gamma * rad)
                 .Line(P1x, P1y, P2x, P2y)
             End If
 
@@ -967,33 +967,33 @@ PrtResult2_error:
             .DrawWidth = 4
 
             '-- Body of the grasp
-            P1x = (AC_Width) * Math.Sin(gamma * pai) - AC_Width_Bend / 2 * Math.Cos(gamma * pai)
-            P1y = (AC_Width) * Math.Cos(gamma * pai) + AC_Width_Bend / 2 * Math.Sin(gamma * pai)
-            P2x = (AC_Width) * Math.Sin(gamma * pai) + AC_Width_Bend / 2 * Math.Cos(gamma * pai)
-            P2y = (AC_Width) * Math.Cos(gamma * pai) - AC_Width_Bend / 2 * Math.Sin(gamma * pai)
+            P1x = (AC_Width) * Math.Sin(gamma * rad) - AC_Width_Bend / 2 * Math.Cos(gamma * rad)
+            P1y = (AC_Width) * Math.Cos(gamma * rad) + AC_Width_Bend / 2 * Math.Sin(gamma * rad)
+            P2x = (AC_Width) * Math.Sin(gamma * rad) + AC_Width_Bend / 2 * Math.Cos(gamma * rad)
+            P2y = (AC_Width) * Math.Cos(gamma * rad) - AC_Width_Bend / 2 * Math.Sin(gamma * rad)
             .Line(P1x, P1y, P2x, P2y)
-            P1x = (AC_Width + AC_Height_Bend) * Math.Sin(gamma * pai) - AC_Width_Bend / 2 * Math.Cos(gamma * pai)
-            P1y = (AC_Width + AC_Height_Bend) * Math.Cos(gamma * pai) + AC_Width_Bend / 2 * Math.Sin(gamma * pai)
-            P2x = (AC_Width + AC_Height_Bend) * Math.Sin(gamma * pai) + AC_Width_Bend / 2 * Math.Cos(gamma * pai)
-            P2y = (AC_Width + AC_Height_Bend) * Math.Cos(gamma * pai) - AC_Width_Bend / 2 * Math.Sin(gamma * pai)
-            .Line(P1x, P1y, P2x, P2y)
-
-            P1x = (AC_Width) * Math.Sin(gamma * pai) - AC_Width_Bend / 2 * Math.Cos(gamma * pai)
-            P1y = (AC_Width) * Math.Cos(gamma * pai) + AC_Width_Bend / 2 * Math.Sin(gamma * pai)
-            P2x = (AC_Width + AC_Height_Bend) * Math.Sin(gamma * pai) - AC_Width_Bend / 2 * Math.Cos(gamma * pai)
-            P2y = (AC_Width + AC_Height_Bend) * Math.Cos(gamma * pai) + AC_Width_Bend / 2 * Math.Sin(gamma * pai)
+            P1x = (AC_Width + AC_Height_Bend) * Math.Sin(gamma * rad) - AC_Width_Bend / 2 * Math.Cos(gamma * rad)
+            P1y = (AC_Width + AC_Height_Bend) * Math.Cos(gamma * rad) + AC_Width_Bend / 2 * Math.Sin(gamma * rad)
+            P2x = (AC_Width + AC_Height_Bend) * Math.Sin(gamma * rad) + AC_Width_Bend / 2 * Math.Cos(gamma * rad)
+            P2y = (AC_Width + AC_Height_Bend) * Math.Cos(gamma * rad) - AC_Width_Bend / 2 * Math.Sin(gamma * rad)
             .Line(P1x, P1y, P2x, P2y)
 
-            P1x = (AC_Width) * Math.Sin(gamma * pai) + AC_Width_Bend / 2 * Math.Cos(gamma * pai)
-            P1y = (AC_Width) * Math.Cos(gamma * pai) - AC_Width_Bend / 2 * Math.Sin(gamma * pai)
-            P2x = (AC_Width + AC_Height_Bend) * Math.Sin(gamma * pai) + AC_Width_Bend / 2 * Math.Cos(gamma * pai)
-            P2y = (AC_Width + AC_Height_Bend) * Math.Cos(gamma * pai) - AC_Width_Bend / 2 * Math.Sin(gamma * pai)
+            P1x = (AC_Width) * Math.Sin(gamma * rad) - AC_Width_Bend / 2 * Math.Cos(gamma * rad)
+            P1y = (AC_Width) * Math.Cos(gamma * rad) + AC_Width_Bend / 2 * Math.Sin(gamma * rad)
+            P2x = (AC_Width + AC_Height_Bend) * Math.Sin(gamma * rad) - AC_Width_Bend / 2 * Math.Cos(gamma * rad)
+            P2y = (AC_Width + AC_Height_Bend) * Math.Cos(gamma * rad) + AC_Width_Bend / 2 * Math.Sin(gamma * rad)
             .Line(P1x, P1y, P2x, P2y)
 
-            P1x = (AC_Width + AC_Height_Bend) * Math.Sin(gamma * pai) - (AC_Width_Bend / 2 + 6) * Math.Cos(gamma * pai)
-            P1y = (AC_Width + AC_Height_Bend) * Math.Cos(gamma * pai) + (AC_Width_Bend / 2 + 6) * Math.Sin(gamma * pai)
-            P2x = (AC_Width + AC_Height_Bend) * Math.Sin(gamma * pai) + (AC_Width_Bend / 2 + 6) * Math.Cos(gamma * pai)
-            P2y = (AC_Width + AC_Height_Bend) * Math.Cos(gamma * pai) - (AC_Width_Bend / 2 + 6) * Math.Sin(gamma * pai)
+            P1x = (AC_Width) * Math.Sin(gamma * rad) + AC_Width_Bend / 2 * Math.Cos(gamma * rad)
+            P1y = (AC_Width) * Math.Cos(gamma * rad) - AC_Width_Bend / 2 * Math.Sin(gamma * rad)
+            P2x = (AC_Width + AC_Height_Bend) * Math.Sin(gamma * rad) + AC_Width_Bend / 2 * Math.Cos(gamma * rad)
+            P2y = (AC_Width + AC_Height_Bend) * Math.Cos(gamma * rad) - AC_Width_Bend / 2 * Math.Sin(gamma * rad)
+            .Line(P1x, P1y, P2x, P2y)
+
+            P1x = (AC_Width + AC_Height_Bend) * Math.Sin(gamma * rad) - (AC_Width_Bend / 2 + 6) * Math.Cos(gamma * rad)
+            P1y = (AC_Width + AC_Height_Bend) * Math.Cos(gamma * rad) + (AC_Width_Bend / 2 + 6) * Math.Sin(gamma * rad)
+            P2x = (AC_Width + AC_Height_Bend) * Math.Sin(gamma * rad) + (AC_Width_Bend / 2 + 6) * Math.Cos(gamma * rad)
+            P2y = (AC_Width + AC_Height_Bend) * Math.Cos(gamma * rad) - (AC_Width_Bend / 2 + 6) * Math.Sin(gamma * rad)
             .Line(P1x, P1y, P2x, P2y)
 
             '------------------------------------------'
@@ -1012,9 +1012,9 @@ PrtResult2_error:
             End If
 
             ' Bxx and Byy are Integer, so the ring centre is rounded to whole millimetres.
-            Bxx = -OrgH * Math.Cos(gamma * pai)
+            Bxx = -OrgH * Math.Cos(gamma * rad)
 
-            Byy = OrgH * Math.Sin(gamma * pai)
+            Byy = OrgH * Math.Sin(gamma * rad)
 
             ' Output ring of radius AC_O1X (10 mm); aspect 1 keeps it round.
             .Circle(Bxx, Byy, AC_O1X, , , , 1)
@@ -1031,18 +1031,18 @@ PrtResult2_error:
 
             ' Dashed line across the gamma axis, 40 mm each side of the square centre. The
             ' dash-dot line after it runs along the axis.
-            P1x = (-40) * Math.Cos(gamma * pai) : P1y = 40 * Math.Sin(gamma * pai) : P2x = 40 * Math.Cos(gamma * pai) : P2y = (-40) * Math.Sin(gamma * pai)
+            P1x = (-40) * Math.Cos(gamma * rad) : P1y = 40 * Math.Sin(gamma * rad) : P2x = 40 * Math.Cos(gamma * rad) : P2y = (-40) * Math.Sin(gamma * rad)
             .Line(P1x, P1y, P2x, P2y)
 
             .DrawStyle = 3 ' Dash-Dot
-            P1x = (-40) * Math.Sin(gamma * pai) : P1y = (-40) * Math.Cos(gamma * pai) : P2x = 40 * Math.Sin(gamma * pai) : P2y = 40 * Math.Cos(gamma * pai)
+            P1x = (-40) * Math.Sin(gamma * rad) : P1y = (-40) * Math.Cos(gamma * rad) : P2x = 40 * Math.Sin(gamma * rad) : P2y = 40 * Math.Cos(gamma * rad)
             .Line(P1x, P1y, P2x, P2y)
 
             '-- Revision 2). New Image Layout
             .ScaleLeft = .ScaleLeft - Bxx : .ScaleTop = .ScaleTop - Byy
 
             .DrawStyle = 1 ' Dash
-            P1x = (-40) * Math.Sin(gamma * pai) : P1y = (-40) * Math.Cos(gamma * pai) : P2x = 40 * Math.Sin(gamma * pai) : P2y = 40 * Math.Cos(gamma * pai)
+            P1x = (-40) * Math.Sin(gamma * rad) : P1y = (-40) * Math.Cos(gamma * rad) : P2x = 40 * Math.Sin(gamma * rad) : P2y = 40 * Math.Cos(gamma * rad)
             .Line(P1x, P1y, P2x, P2y)
 
             .DrawStyle = 0 ' Solid
@@ -1067,17 +1067,17 @@ PrtResult2_error:
             ' swap, and the sum is the same either way.
             If alpha + beta >= 180 Then
                 '-- upper lope
-                P1x = -1 * AC_O1X * Math.Cos(Al_X * pai)
-                P1y = AC_O1X * Math.Sin(Al_X * pai)
-                P2x = P1x + AC_LopeLen * Math.Sin(Al_X * pai)
-                P2y = P1y + AC_LopeLen * Math.Cos(Al_X * pai)
+                P1x = -1 * AC_O1X * Math.Cos(Al_X * rad)
+                P1y = AC_O1X * Math.Sin(Al_X * rad)
+                P2x = P1x + AC_LopeLen * Math.Sin(Al_X * rad)
+                P2y = P1y + AC_LopeLen * Math.Cos(Al_X * rad)
                 .Line(P1x, P1y, P2x, P2y)
 
                 '-- lower lope
-                P1x = AC_O1X * Math.Cos(Sh_X * pai)
-                P1y = AC_O1X * Math.Sin(Sh_X * pai)
-                P2x = P1x - AC_LopeLen * Math.Sin(Sh_X * pai)
-                P2y = P1y + AC_LopeLen * Math.Cos(Sh_X * pai)
+                P1x = AC_O1X * Math.Cos(Sh_X * rad)
+                P1y = AC_O1X * Math.Sin(Sh_X * rad)
+                P2x = P1x - AC_LopeLen * Math.Sin(Sh_X * rad)
+                P2y = P1y + AC_LopeLen * Math.Cos(Sh_X * rad)
                 .Line(P1x, P1y, P2x, P2y)
                 ' After the angle range over 180 ' the shape of lope is opposite
 
@@ -1086,46 +1086,46 @@ PrtResult2_error:
                 P1y = 0
                 ' Arrow shaft is AC_O2X (18 mm) long, at half the difference of the two angles,
                 ' with two AC_ArrowLen (3 mm) head strokes at 45 degrees on either side.
-                P2x = -1 * AC_O2X * Math.Sin((Al_X - Sh_X) / 2 * pai)
-                P2y = -1 * AC_O2X * Math.Cos((Al_X - Sh_X) / 2 * pai)
+                P2x = -1 * AC_O2X * Math.Sin((Al_X - Sh_X) / 2 * rad)
+                P2y = -1 * AC_O2X * Math.Cos((Al_X - Sh_X) / 2 * rad)
                 .Line(P1x, P1y, P2x, P2y)
                 P1x = P2x
                 P1y = P2y
-                P2x = P1x - 1 * AC_ArrowLen * Math.Sin(((-(Al_X - Sh_X)) / 2 + 45) * pai)
-                P2y = P1y + AC_ArrowLen * Math.Cos(((-(Al_X - Sh_X)) / 2 + 45) * pai)
+                P2x = P1x - 1 * AC_ArrowLen * Math.Sin(((-(Al_X - Sh_X)) / 2 + 45) * rad)
+                P2y = P1y + AC_ArrowLen * Math.Cos(((-(Al_X - Sh_X)) / 2 + 45) * rad)
                 .Line(P1x, P1y, P2x, P2y)
-                P2x = P1x + AC_ArrowLen * Math.Sin(((Al_X - Sh_X) / 2 + 45) * pai)
-                P2y = P1y + AC_ArrowLen * Math.Cos(((Al_X - Sh_X) / 2 + 45) * pai)
+                P2x = P1x + AC_ArrowLen * Math.Sin(((Al_X - Sh_X) / 2 + 45) * rad)
+                P2y = P1y + AC_ArrowLen * Math.Cos(((Al_X - Sh_X) / 2 + 45) * rad)
                 .Line(P1x, P1y, P2x, P2y)
 
             Else
                 '-- upper lope
-                P1x = AC_O1X * Math.Cos(Al_X * pai)
-                P1y = -1 * AC_O1X * Math.Sin(Al_X * pai)
-                P2x = P1x + AC_LopeLen * Math.Sin(Al_X * pai)
-                P2y = P1y + AC_LopeLen * Math.Cos(Al_X * pai)
+                P1x = AC_O1X * Math.Cos(Al_X * rad)
+                P1y = -1 * AC_O1X * Math.Sin(Al_X * rad)
+                P2x = P1x + AC_LopeLen * Math.Sin(Al_X * rad)
+                P2y = P1y + AC_LopeLen * Math.Cos(Al_X * rad)
                 .Line(P1x, P1y, P2x, P2y)
 
                 '-- lower lope
-                P1x = -1 * AC_O1X * Math.Cos(Sh_X * pai)
-                P1y = -1 * AC_O1X * Math.Sin(Sh_X * pai)
-                P2x = P1x - AC_LopeLen * Math.Sin(Sh_X * pai)
-                P2y = P1y + AC_LopeLen * Math.Cos(Sh_X * pai)
+                P1x = -1 * AC_O1X * Math.Cos(Sh_X * rad)
+                P1y = -1 * AC_O1X * Math.Sin(Sh_X * rad)
+                P2x = P1x - AC_LopeLen * Math.Sin(Sh_X * rad)
+                P2y = P1y + AC_LopeLen * Math.Cos(Sh_X * rad)
                 .Line(P1x, P1y, P2x, P2y)
 
                 'Arc
                 P1x = 0
                 P1y = 0
-                P2x = AC_O2X * Math.Sin((Al_X - Sh_X) / 2 * pai)
-                P2y = AC_O2X * Math.Cos((Al_X - Sh_X) / 2 * pai)
+                P2x = AC_O2X * Math.Sin((Al_X - Sh_X) / 2 * rad)
+                P2y = AC_O2X * Math.Cos((Al_X - Sh_X) / 2 * rad)
                 .Line(P1x, P1y, P2x, P2y)
                 P1x = P2x
                 P1y = P2y
-                P2x = P1x - AC_ArrowLen * Math.Sin(((Al_X - Sh_X) / 2 + 45) * pai)
-                P2y = P1y - AC_ArrowLen * Math.Cos(((Al_X - Sh_X) / 2 + 45) * pai)
+                P2x = P1x - AC_ArrowLen * Math.Sin(((Al_X - Sh_X) / 2 + 45) * rad)
+                P2y = P1y - AC_ArrowLen * Math.Cos(((Al_X - Sh_X) / 2 + 45) * rad)
                 .Line(P1x, P1y, P2x, P2y)
-                P2x = P1x + AC_ArrowLen * Math.Sin(((-(Al_X - Sh_X)) / 2 + 45) * pai)
-                P2y = P1y - AC_ArrowLen * Math.Cos(((-(Al_X - Sh_X)) / 2 + 45) * pai)
+                P2x = P1x + AC_ArrowLen * Math.Sin(((-(Al_X - Sh_X)) / 2 + 45) * rad)
+                P2y = P1y - AC_ArrowLen * Math.Cos(((-(Al_X - Sh_X)) / 2 + 45) * rad)
                 .Line(P1x, P1y, P2x, P2y)
             End If
 
@@ -1150,15 +1150,15 @@ PrtResult2_error:
                 ' Two dotted arcs, of radius 26 and 24 mm, mark each of two opposite quarter
                 ' circles turned by gamma. The other fulcrum setting uses the remaining two
                 ' quarters.
-                .Circle(0, 0, AC_Shaft_Height, 0, ((180 + gamma) Mod 360) * pai, ((270 + gamma) Mod 360) * pai, 1)
-                .Circle(0, 0, AC_BaseLength_O2, 0, ((180 + gamma) Mod 360) * pai, ((270 + gamma) Mod 360) * pai, 1)
-                .Circle(0, 0, AC_Shaft_Height, 0, ((0 + gamma) Mod 360) * pai, ((90 + gamma) Mod 360) * pai, 1)
-                .Circle(0, 0, AC_BaseLength_O2, 0, ((0 + gamma) Mod 360) * pai, ((90 + gamma) Mod 360) * pai, 1)
+                .Circle(0, 0, AC_Shaft_Height, 0, ((180 + gamma) Mod 360) * rad, ((270 + gamma) Mod 360) * rad, 1)
+                .Circle(0, 0, AC_BaseLength_O2, 0, ((180 + gamma) Mod 360) * rad, ((270 + gamma) Mod 360) * rad, 1)
+                .Circle(0, 0, AC_Shaft_Height, 0, ((0 + gamma) Mod 360) * rad, ((90 + gamma) Mod 360) * rad, 1)
+                .Circle(0, 0, AC_BaseLength_O2, 0, ((0 + gamma) Mod 360) * rad, ((90 + gamma) Mod 360) * rad, 1)
             Else
-                .Circle(0, 0, AC_Shaft_Height, 0, ((270 + gamma) Mod 360) * pai, ((360 + gamma) Mod 360) * pai, 1)
-                .Circle(0, 0, AC_BaseLength_O2, 0, ((270 + gamma) Mod 360) * pai, ((360 + gamma) Mod 360) * pai, 1)
-                .Circle(0, 0, AC_Shaft_Height, 0, ((90 + gamma) Mod 360) * pai, ((180 + gamma) Mod 360) * pai, 1)
-                .Circle(0, 0, AC_BaseLength_O2, 0, ((90 + gamma) Mod 360) * pai, ((180 + gamma) Mod 360) * pai, 1)
+                .Circle(0, 0, AC_Shaft_Height, 0, ((270 + gamma) Mod 360) * rad, ((360 + gamma) Mod 360) * rad, 1)
+                .Circle(0, 0, AC_BaseLength_O2, 0, ((270 + gamma) Mod 360) * rad, ((360 + gamma) Mod 360) * rad, 1)
+                .Circle(0, 0, AC_Shaft_Height, 0, ((90 + gamma) Mod 360) * rad, ((180 + gamma) Mod 360) * rad, 1)
+                .Circle(0, 0, AC_BaseLength_O2, 0, ((90 + gamma) Mod 360) * rad, ((180 + gamma) Mod 360) * rad, 1)
             End If
         End With
         Exit Sub
