@@ -756,15 +756,15 @@ Public Class frmInput
     ''' Sensor load for size i: the tension part g_Ft, the roller-weight part g_Fr, and their sum
     ''' g_P.
     ''' </summary>
-    Private Sub GetP(ByVal i As Int32)
+    Private Sub GetP(ByVal i As Integer)
 
         Dim rad As Double
 
-        Dim m As Double
+        Dim tfs As Double
         Dim k1 As Double
         Dim k2 As Double
 
-        Dim myu As Double
+        Dim wrf As Double
 
         Dim a As Double
         Dim c As Double
@@ -776,11 +776,11 @@ Public Class frmInput
         rad = g_PI / 180
 
         ' Tfs: N -> kgf
-        m = g_InData.Tfs
+        tfs = g_InData.Tfs
         ' Only the tension follows the unit setting. The roller and bearing weights are always
         ' taken as kg, matching their fixed [kg] labels.
         If g_Tani = 1 Then
-            m = m / KNCONV
+            tfs = tfs / KNCONV
         End If
 
         ' The wrap angles are measured relative to the mounting angle: alpha minus gamma on one
@@ -794,11 +794,11 @@ Public Class frmInput
         If g_InData.method = 0 Then
             ' Two-sensor detection adds the bearing weight twice; every other method adds it once.
             ' Wp is entered per pillow block bearing.
-            myu = g_InData.Wr + 2 * g_InData.Wp
+            wrf = g_InData.Wr + 2 * g_InData.Wp
         Else
-            myu = g_InData.Wr + g_InData.Wp
+            wrf = g_InData.Wr + g_InData.Wp
         End If
-        g_Wrf = myu
+        g_Wrf = wrf
 
         a = g_SensData(g_Type).a(i)
         c = g_SensData(g_Type).c(i) + g_InData.H
@@ -810,34 +810,33 @@ Public Class frmInput
         k2 = 1 / (2 * a) * ((a + g_InData.L) * Math.Cos(GM * rad) + c * Math.Sin(GM * rad))
 
         If g_InData.method = 0 Or g_InData.method = 1 Or g_InData.method = 2 Then
-            g_Ft(i) = k1 * m
-            g_Fr(i) = k2 * myu
+            g_Ft(i) = k1 * tfs
+            g_Fr(i) = k2 * wrf
         Else
             ' Methods 3 and 4 double both load parts; methods 0, 1 and 2 use them as computed.
-            g_Ft(i) = 2 * k1 * m
-            g_Fr(i) = 2 * k2 * myu
+            g_Ft(i) = 2 * k1 * tfs
+            g_Fr(i) = 2 * k2 * wrf
         End If
 
         g_P(i) = g_Ft(i) + g_Fr(i)
 
     End Sub
 
-    Private Sub GetZ(ByVal i As Object)
+    Private Sub GetZ(ByVal i As Integer)
 
         Dim r As Double
-        Dim k1 As Double
+        Dim k2 As Double
 
-        ' The local k1 holds the sensor's k2, not its k1.
         r = g_SensData(g_Type).rs(i)
-        k1 = g_SensData(g_Type).k2(i)
+        k2 = g_SensData(g_Type).k2(i)
 
         ' Zt
 
-        g_Zt(i) = r * 1 / (k1) * g_Ft(i)
+        g_Zt(i) = r / k2 * g_Ft(i)
 
         ' Zr
 
-        g_Zr(i) = r * 1 / (k1) * g_Fr(i)
+        g_Zr(i) = r / k2 * g_Fr(i)
 
 
         g_Zs(i) = g_Zt(i) + g_Zr(i)
@@ -847,7 +846,7 @@ Public Class frmInput
     ''' <summary>
     ''' Reads g_Ft and g_Fr from GetP. Its g_Vt feeds GetS.
     ''' </summary>
-    Private Sub GetV(ByVal i As Object)
+    Private Sub GetV(ByVal i As Integer)
 
         Dim k1 As Double
         Dim rp As Double
@@ -867,7 +866,7 @@ Public Class frmInput
 
     End Sub
 
-    Private Sub GetS(ByVal i As Object)
+    Private Sub GetS(ByVal i As Integer)
 
         ' Sensitivity is inverse to the tension output. Methods 0, 1 and 3 give 5000 / Vt, methods
         ' 2 and 4 give 10000 / Vt, so Vt = 50 gives 100 or 200. These are Double divisions, so Vt
@@ -884,7 +883,7 @@ Public Class frmInput
     ''' <summary>
     ''' Rotation rate F1, resonance frequencies F2 and F3 in Hz, and E and PB for size i.
     ''' </summary>
-    Private Sub GetF(ByVal i As Object)
+    Private Sub GetF(ByVal i As Integer)
 
         Dim a As Double
         Dim c As Double

@@ -9,7 +9,7 @@ Public Class frmResult2
     Dim lblF3(9) As Label
     Dim LblF1F2(9) As Label
     Dim lblF1F3(9) As Label
-    Dim lblPE(9) As Label
+    Dim lblE(9) As Label
     Dim lblPB(9) As Label
     Dim rect_shp(9) As RectangleShape
 
@@ -44,7 +44,7 @@ Public Class frmResult2
             lblF3(i) = Me.Controls("lblF3_" + i.ToString)
             LblF1F2(i) = Me.Controls("LblF1F2_" + i.ToString)
             lblF1F3(i) = Me.Controls("LblF1F3_" + i.ToString)
-            lblPE(i) = Me.Controls("lblE" + i.ToString)
+            lblE(i) = Me.Controls("lblE" + i.ToString)
             lblPB(i) = Me.Controls("lblB" + i.ToString)
         Next i
 
@@ -68,7 +68,7 @@ Public Class frmResult2
         lblF3(i).Visible = bDataVisible
         LblF1F2(i).Visible = bDataVisible
         lblF1F3(i).Visible = bDataVisible
-        lblPE(i).Visible = bDataVisible
+        lblE(i).Visible = bDataVisible
         lblPB(i).Visible = bDataVisible
         rect_shp(i).Visible = bDataVisible
 
@@ -92,7 +92,7 @@ Public Class frmResult2
             lblF3(i).Text = Format(g_F3(i), "0.0")
             LblF1F2(i).Text = Format(g_F1(i) / g_F2(i), "0.00")
             lblF1F3(i).Text = Format(g_F1(i) / g_F3(i), "0.00")
-            lblPE(i).Text = Format(g_E(i), "0.00")
+            lblE(i).Text = Format(g_E(i), "0.00")
             If g_Tani = 1 Then
                 ' When g_Tani is 1, the force is scaled by 9.8 and shown to one decimal. For
                 ' example, 2.00 becomes 19.6.
