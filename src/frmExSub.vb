@@ -36,22 +36,14 @@ Public Class frmExSub
     ''' frmExplanation calls it again to load another page into the open form.
     ''' </summary>
     Friend Sub frmExSub_Shown(sender As Object, e As EventArgs) Handles Me.Shown
-        Dim pathstr As String
-        Dim str As String
-
-        pathstr = System.Windows.Forms.Application.StartupPath()
-
-        str = Nothing
         ' The page path is StartupPath plus g_FileName, so g_FileName must be set before this form
         ' is shown.
-        WebBrowser1.Navigate(pathstr & "\" & g_FileName) 'Move to Html
+        WebBrowser1.Navigate(System.Windows.Forms.Application.StartupPath() & "\" & g_FileName) 'Move to Html
         ' Waits here, handling messages, until the browser reports the page as complete or the form
         ' is closed.
         Do While Me.Visible AndAlso WebBrowser1.ReadyState <> WebBrowserReadyState.Complete
-            str = "Wait!"
-            Label2.Text = str
+            Label2.Text = "Wait!"
             System.Windows.Forms.Application.DoEvents()
         Loop
-        str = ""         ' The message is displayed
     End Sub
 End Class

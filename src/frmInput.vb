@@ -132,11 +132,9 @@ Public Class frmInput
         g_InData.gamma = 20
         g_InData.L = 20
 
-        txtDate.Text = Format(Now(), res_date_format)
-        Dim dateRead As Date = Now()
-        ' The second assignment overrides the first and fixes the culture to en-US, so the text
-        ' does not follow the machine's regional settings.
-        txtDate.Text = dateRead.ToString(res_date_format, CultureInfo.CreateSpecificCulture("EN-US"))
+        ' The culture is fixed to en-US, so the text does not follow the machine's regional
+        ' settings.
+        txtDate.Text = Now().ToString(res_date_format, CultureInfo.CreateSpecificCulture("EN-US"))
 
         ' The origin is read once from the axis lines before the first ImageDraw moves them, so
         ' every later drawing rotates about this same point. This must stay before
@@ -187,8 +185,8 @@ Public Class frmInput
         g_InData.alpha = CInt(Val(txtInput(3).Text))
         g_InData.beta = CInt(Val(txtInput(4).Text))
         g_InData.gamma = CInt(Val(txtInput(5).Text))
-        g_InData.L = CDbl(Val(txtInput(6).Text))
-        g_InData.H = CDbl(Val(txtInput(7).Text))
+        g_InData.L = Val(txtInput(6).Text)
+        g_InData.H = Val(txtInput(7).Text)
 
         If g_InData.alpha > 180 Or g_InData.alpha < -180 Then
             MsgBox(res_error_001, MsgBoxStyle.Information, res_msg_001)
@@ -281,10 +279,9 @@ Public Class frmInput
         Dim f As Font = New Font(Me.Font.FontFamily, 12)
         Dim sb As New SolidBrush(Color.Black)
 
-        Dim pc As PictureBox = Picture1
-        pc.Image?.Dispose()
-        pc.Image = New Bitmap(pc.Width, pc.Height)
-        Dim g As Graphics = Graphics.FromImage(pc.Image)
+        Picture1.Image?.Dispose()
+        Picture1.Image = New Bitmap(Picture1.Width, Picture1.Height)
+        Dim g As Graphics = Graphics.FromImage(Picture1.Image)
 
         p.DashStyle = DashStyle.Dot
         p.DashPattern = New Single() {4, 4}
@@ -339,7 +336,7 @@ Public Class frmInput
         ' 25 gives 500, which is drawn as 400.
         conv_l = L_CONST * ll
         If conv_l > L_MAX Then
-            conv_l = CDbl(L_MAX)
+            conv_l = L_MAX
         ElseIf conv_l < -L_MAX Then
             conv_l = -L_MAX
         End If
@@ -362,15 +359,15 @@ Public Class frmInput
             ' k is folded into 0..360, but 270 - k can still be negative (k = 300 gives -30). VB
             ' Mod keeps the sign, and DrawArc accepts a negative start angle.
             If g_InData.fulcrum = 0 Then
-                g.DrawArc(q, New Rectangle(rollX - conv(800), rollY - conv(800), conv(1600), conv(1600)), CSng((270 - k) Mod 360), 90)
-                g.DrawArc(q, New Rectangle(rollX - conv(740), rollY - conv(740), conv(1480), conv(1480)), CSng((270 - k) Mod 360), 90)
-                g.DrawArc(q, New Rectangle(rollX - conv(800), rollY - conv(800), conv(1600), conv(1600)), CSng((90 - k) Mod 360), 90)
-                g.DrawArc(q, New Rectangle(rollX - conv(740), rollY - conv(740), conv(1480), conv(1480)), CSng((90 - k) Mod 360), 90)
+                g.DrawArc(q, New Rectangle(rollX - conv(800), rollY - conv(800), conv(1600), conv(1600)), (270 - k) Mod 360, 90)
+                g.DrawArc(q, New Rectangle(rollX - conv(740), rollY - conv(740), conv(1480), conv(1480)), (270 - k) Mod 360, 90)
+                g.DrawArc(q, New Rectangle(rollX - conv(800), rollY - conv(800), conv(1600), conv(1600)), (90 - k) Mod 360, 90)
+                g.DrawArc(q, New Rectangle(rollX - conv(740), rollY - conv(740), conv(1480), conv(1480)), (90 - k) Mod 360, 90)
             Else
-                g.DrawArc(q, New Rectangle(rollX - conv(800), rollY - conv(800), conv(1600), conv(1600)), CSng((180 - k) Mod 360), 90)
-                g.DrawArc(q, New Rectangle(rollX - conv(740), rollY - conv(740), conv(1480), conv(1480)), CSng((180 - k) Mod 360), 90)
-                g.DrawArc(q, New Rectangle(rollX - conv(800), rollY - conv(800), conv(1600), conv(1600)), CSng((0 - k) Mod 360), 90)
-                g.DrawArc(q, New Rectangle(rollX - conv(740), rollY - conv(740), conv(1480), conv(1480)), CSng((0 - k) Mod 360), 90)
+                g.DrawArc(q, New Rectangle(rollX - conv(800), rollY - conv(800), conv(1600), conv(1600)), (180 - k) Mod 360, 90)
+                g.DrawArc(q, New Rectangle(rollX - conv(740), rollY - conv(740), conv(1480), conv(1480)), (180 - k) Mod 360, 90)
+                g.DrawArc(q, New Rectangle(rollX - conv(800), rollY - conv(800), conv(1600), conv(1600)), (0 - k) Mod 360, 90)
+                g.DrawArc(q, New Rectangle(rollX - conv(740), rollY - conv(740), conv(1480), conv(1480)), (0 - k) Mod 360, 90)
             End If
         End If
 
@@ -604,8 +601,6 @@ Public Class frmInput
 
         End If
 
-        pc = Nothing
-
         p.Dispose()
         s.Dispose()
         p2.Dispose()
@@ -618,7 +613,7 @@ Public Class frmInput
 
     Private Function funcGetType() As Integer
 
-        Return CInt(ComboBox1.SelectedIndex)
+        Return ComboBox1.SelectedIndex
 
     End Function
 
@@ -650,16 +645,16 @@ Public Class frmInput
             End If
         End If
 
-        g_InData.Tfs = CDbl(Val(txtInput(0).Text))
-        g_InData.D = CDbl(Val(txtInput(1).Text))
-        g_InData.Wr = CDbl(Val(txtInput(2).Text))
+        g_InData.Tfs = Val(txtInput(0).Text)
+        g_InData.D = Val(txtInput(1).Text)
+        g_InData.Wr = Val(txtInput(2).Text)
         g_InData.alpha = CInt(Val(txtInput(3).Text))
         g_InData.beta = CInt(Val(txtInput(4).Text))
         g_InData.gamma = CInt(Val(txtInput(5).Text))
-        g_InData.L = CDbl(Val(txtInput(6).Text))
-        g_InData.H = CDbl(Val(txtInput(7).Text))
-        g_InData.Wp = CDbl(Val(txtInput(8).Text))
-        g_InData.V = CDbl(Val(txtInput(9).Text))
+        g_InData.L = Val(txtInput(6).Text)
+        g_InData.H = Val(txtInput(7).Text)
+        g_InData.Wp = Val(txtInput(8).Text)
+        g_InData.V = Val(txtInput(9).Text)
 
         ' Zero is tested before sign, so an empty or non-numeric box (Val gives 0) gets the zero
         ' message. V may be 0; H, L and Wp are not checked.

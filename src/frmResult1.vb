@@ -10,7 +10,6 @@ Public Class frmResult1
 
     Private Sub frmResult1_Load(sender As Object, e As EventArgs) Handles Me.Load
         Dim ii, jj As Integer
-        Dim strName As String
         Dim wfbase As Double
         'strikethrough
         Dim ObjFont1 As New Font(lblName0.Font.FontFamily, lblName0.Font.Size, FontStyle.Strikeout)
@@ -98,8 +97,7 @@ Public Class frmResult1
             For jj = 0 To 9
                 SensCheckSub(0, ii, jj) = True
             Next
-            strName = (ii + 1).ToString() + " " + g_SensData(g_Type).SensName(ii)
-            lblName(ii).Text = strName
+            lblName(ii).Text = (ii + 1).ToString() + " " + g_SensData(g_Type).SensName(ii)
             If g_Tani = 1 Then
 
                 ' Newton display is kgf times 9.8, rounded to whole numbers, so 10.0 becomes "98".
@@ -194,7 +192,6 @@ Public Class frmResult1
         pr.NewPage()
         PrtResult2(pr)
         pr.EndDoc()
-        pr = Nothing
 
     End Sub
 

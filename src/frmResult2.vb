@@ -16,7 +16,6 @@ Public Class frmResult2
     Private Sub frmResult2_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Dim i As Integer
         Dim j As Integer
-        Dim s1 As String
         Dim Font2 As Font
         Font2 = New Font(lblName0.Font.FontFamily, lblName0.Font.Size, FontStyle.Strikeout)
         'ｼﾘｰｽﾞ名
@@ -84,9 +83,7 @@ Public Class frmResult2
             For j = 0 To 9
                 SensCheckSub(1, i, j) = True        'ｻﾌﾞｼﾘｰｽﾞ選択の初期化
             Next
-            j = i + 1
-            s1 = j.ToString + " " + g_SensData(g_Type).SensName(i)
-            lblName(i).Text = s1
+            lblName(i).Text = (i + 1).ToString + " " + g_SensData(g_Type).SensName(i)
             lblF1(i).Text = Format(g_F1(i), "0.0")
             lblF2(i).Text = Format(g_F2(i), "0.0")
             lblF3(i).Text = Format(g_F3(i), "0.0")
@@ -144,7 +141,6 @@ Public Class frmResult2
 
         Call PrtResult2(prn)    '印刷処理()
         prn.EndDoc()    '印刷終了
-        prn = Nothing   'オブジェクト解放
 
     End Sub
 

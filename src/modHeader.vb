@@ -248,7 +248,7 @@ Module modHeader
     ''' A model has twice the k1, k2 and rf of its B partner, for example 42.1 and 84.2.
     ''' </summary>
     Private Sub subSensDataTypeDefault()
-        Dim i As Integer, j As Integer
+        Dim j As Integer
         Dim sensType As Integer
         sensType = 0
         '-----------
@@ -355,7 +355,7 @@ Module modHeader
     ''' DT of 594.
     ''' </summary>
     Private Sub subSensDataTypeExp1()
-        Dim i As Integer, j As Integer
+        Dim j As Integer
         Dim sensType As Integer
         sensType = 1
         '-----------
@@ -461,7 +461,6 @@ Module modHeader
     ''' Name 8 is left blank, while its numeric slots keep the type 0 values.
     ''' </summary>
     Private Sub subSensDataTypeExp2()
-        Dim i As Integer, j As Integer
         Dim sensType As Integer
         sensType = 2
         '-----------

@@ -17,7 +17,7 @@ Module modPrint
 		Dim RetStr, StrTmp As String
 		Dim LRM, LR1, RM1 As Integer
 		Dim LabelWidth As Double
-		Dim Value1, Value2 As Double
+		Dim Value2 As Double
         Dim RowCnt As Integer
         Dim Yst As Double
         Dim Rot As Integer
@@ -87,8 +87,6 @@ Module modPrint
             StrTmp = frmInput.txtFNmame.Text
 
             .FontBold = True
-            LabelWidth = (1 / 3) * .TextHeight(RetStr)
-            .CurrentY = .CurrentY - 0
 
             .FontSize = My.Resources.res_print_font_size_customer  '' 20161209
             .Write(StrTmp)
@@ -484,8 +482,6 @@ Module modPrint
                 End If
                 '' '' 20150817 end
 
-                Value1 = g_SensData(g_Type).rf(i)
-                If g_InData.method = 3 Then Value1 = Value1 / 2
                 If SensCheckSub(0, i, 2) = False Then
                     .Line(LRM + 2, Value2, LRM + 9, Value2 + 2)
                     .Line(LRM + 2, Value2 + 2, LRM + 9, Value2)
@@ -544,7 +540,7 @@ PrtResult1_error:
         Dim i, LRM As Integer
         Dim RetStr As String
         Dim LabelWidth As Double
-        Dim Value1, Value2 As Double
+        Dim Value2 As Double
         Dim RowCnt As Integer
         Dim FSz As Integer
         Dim Yst As Double
@@ -771,22 +767,12 @@ PrtResult1_error:
             For i = 0 To RowCnt - 1
                 Value2 = 9.5 + (i * 2)
 
-                ' Calculate the Ft/Fd
-                If g_F2(i) <> 0 Then
-                    Value1 = (g_F1(i) / g_F2(i))
-                End If
-
                 ' Check 3 crosses the F1/F2 cell (42 to 49) and check 4 crosses the F1/F3 cell (49
                 ' to 56).
                 If SensCheckSub(1, i, 3) = False Then
                     .Line(LRM + 42, Value2, LRM + 49, Value2 + 2)
                     .Line(LRM + 42, Value2 + 2, LRM + 49, Value2)
                 End If
-                ' Calculate the Ft/Fr
-                If g_F3(i) <> 0 Then
-                    Value1 = (g_F1(i) / g_F3(i))
-                End If
-
                 If SensCheckSub(1, i, 4) = False Then
                     .Line(LRM + 49, Value2, LRM + 56, Value2 + 2)
                     .Line(LRM + 49, Value2 + 2, LRM + 56, Value2)
