@@ -1,6 +1,5 @@
 Imports System.Globalization
 
-Imports System.Drawing.Image
 Imports System.Drawing.Drawing2D
 Imports ZenroRo.My.Resources
 
